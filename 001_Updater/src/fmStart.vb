@@ -1,0 +1,198 @@
+Imports System.IO
+Imports System.Net
+
+Public Class fmStart
+    Dim lb1 As New ListBox, lb2 As New ListBox, lb3 As New ListBox, lb4 As New ListBox, lb5 As New ListBox, lb6 As New ListBox
+    Dim AppPath As String = Application.StartupPath & "\"
+    Dim UpPath As String = Application.StartupPath & "\Update\"
+    Dim ftpPath As String = "ftp://127.0.0.1/server/"
+    Dim Benutzer As String = "administrator"
+    Dim PW As String = "<password>"
+    Dim pingstr As String = "192.168.115.52"
+    Dim Logdatei As String
+
+
+    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Logdatei = My.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData & "\EventLog.log"
+        Label4.Text = "Prüfe auf neue Version....."
+        Timer1.Enabled = True
+    End Sub
+
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        Dim result As Long
+        Timer1.Enabled = False
+        Dim ende As Boolean = False
+        Dim zeile As String
+        Dim Reader As System.IO.StreamReader
+        Dim reqFTPServer As System.Net.FtpWebRequest = WebRequest.Create(ftpPath)
+        Dim cnt As Integer = 0
+        lb1.Items.Clear()
+        lb2.Items.Clear()
+        ListBox1.Items.Clear()
+        ListBox2.Items.Clear()
+        TreeView1.Nodes.Clear()
+
+        'Wenn nicht vorhanden Updateverzeichnis anlegen
+        If My.Computer.FileSystem.DirectoryExists(UpPath) Then
+        Else
+            My.Computer.FileSystem.CreateDirectory(UpPath)
+        End If
+
+        'Inhalt Update-Verzeichnis prüfen und leeren
+        For Each out As String In My.Computer.FileSystem.GetFiles(UpPath, FileIO.SearchOption.SearchAllSubDirectories, "*.*")
+            My.Computer.FileSystem.DeleteFile(out, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+        Next
+
+        LogMessage("auf Konnektivität prüfen", Logdatei)
+        Dim val As Boolean = False
+        'Erreichbarkeit des Servers prüfen
+        Try
+            val = My.Computer.Network.Ping(pingstr, 1000)
+        Catch
+            'Fehlermeldung
+            val = False
+            LogMessage("Keine Verbindung zum Server. Update wird abgebrochen !", Logdatei)
+            MsgBox("Keine Verbindung zum Server. Update wird abgebrochen !")
+            Timer2.Enabled = True
+        End Try
+
+
+        If val = True Then
+            Try
+                LogMessage("Ping auf Server erfolgreich.", Logdatei)
+                reqFTPServer.Credentials = New NetworkCredential(Benutzer, PW)
+                reqFTPServer.Method = WebRequestMethods.Ftp.ListDirectory
+                Reader = New StreamReader(reqFTPServer.GetResponse().GetResponseStream())
+                zeile = Reader.ReadLine
+
+                Do While zeile IsNot Nothing
+                    If zeile <> "." And zeile <> ".." AndAlso IsPlainFileName(zeile) Then
+                        If My.Computer.FileSystem.FileExists(AppPath & zeile) Then
+                            lb1.Items.Add(zeile)
+                            ListBox2.Items.Add(zeile)
+                        Else
+                            lb2.Items.Add(zeile)
+                            TreeView1.Nodes.Add(zeile)
+                        End If
+                        ListBox1.Items.Add(zeile)
+                    End If
+                    zeile = Reader.ReadLine
+                Loop
+                Reader.Close()
+                Reader = Nothing
+                reqFTPServer = Nothing
+
+                cnt = 0
+                If lb2.Items.Count Then
+                    Do While cnt < lb2.Items.Count
+                        My.Computer.Network.DownloadFile(ftpPath & lb2.Items(cnt), UpPath & lb2.Items(cnt), Benutzer, PW)
+                        cnt = cnt + 1
+                    Loop
+                End If
+
+                cnt = 0
+                Do While cnt < lb1.Items.Count
+                    My.Computer.Network.DownloadFile(ftpPath & lb1.Items(cnt), UpPath & lb1.Items(cnt), Benutzer, PW)
+                    cnt = cnt + 1
+                Loop
+
+                'lb1 = beide listen gleich
+
+                cnt = 0
+                Do While cnt < lb1.Items.Count
+                    Dim fininfoup As New System.IO.FileInfo(UpPath & lb1.Items(cnt))
+                    result = fininfoup.Length
+                    Dim fininfolo As New System.IO.FileInfo(AppPath & lb1.Items(cnt))
+                    Dim newResult As Long = fininfolo.Length
+                    If result <> newResult Then
+                        'lb2 = Lokale Dateien mit anderer Dateilänge
+                        lb2.Items.Add(lb1.Items(cnt))
+                        TreeView1.Nodes.Add(lb1.Items(cnt))
+                    End If
+                    cnt = cnt + 1
+                Loop
+
+                cnt = 0
+                If lb2.Items.Count Then
+                    Do While cnt < lb2.Items.Count
+                        Dim myCopy As String
+                        If lb2.Items(cnt) = "Updater.exe" Then
+                            myCopy = "DL_"
+                        Else
+                            myCopy = ""
+                        End If
+                        'Aktualisierung starten
+                        My.Computer.FileSystem.CopyFile(UpPath & lb2.Items(cnt), AppPath & myCopy & lb2.Items(cnt), True)
+                        LogMessage("Datei " & lb2.Items(cnt) & " im Download.", Logdatei)
+                        cnt = cnt + 1
+                    Loop
+                    Label4.Text = "Aktualisierung fertig "
+                    LogMessage("Aktualisierung fertig.", Logdatei)
+                Else
+                    Label4.Text = "Keine Aktion nötig"
+                    LogMessage("Keine Aktion nötig.", Logdatei)
+                End If
+            Catch ex As Exception
+                MsgBox(Err.Number & (ex.Message & ex.StackTrace.ToString))
+                Timer2.Enabled = True
+            End Try
+        Else
+            LogMessage("Keine Verbindung zum Server. Update wird abgebrochen !", Logdatei)
+            MsgBox("Keine Verbindung zum Server. Update wird abgebrochen !")
+        End If
+        '-> Start
+        Timer2.Enabled = True
+
+    End Sub
+
+    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
+        Timer2.Enabled = False
+
+        Label4.Text = "Starte Geb-Check.exe"
+        Timer3.Enabled = True
+    End Sub
+
+    Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer3.Tick
+
+        Timer3.Enabled = False
+        LogMessage("Starte Geb-Check.exe.", Logdatei)
+        Process.Start(AppPath & "Geb-Check.exe")
+
+        LogMessage("Update beendet.", Logdatei)
+        Application.Exit()
+    End Sub
+
+    Private Sub btnDetails_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDetails.Click
+        If btnDetails.Text = "Mehr ->" Then
+            Me.Height = 352
+            btnDetails.Text = "<- weniger"
+        Else
+            Me.Height = 111
+            btnDetails.Text = "Mehr ->"
+        End If
+
+    End Sub
+
+    Private Function IsPlainFileName(ByVal name As String) As Boolean
+        If String.IsNullOrEmpty(name) OrElse name.IndexOfAny(Path.GetInvalidFileNameChars()) >= 0 Then
+            Return False
+        End If
+        Return Path.GetFileName(name) = name
+    End Function
+
+    ' logging
+    Public Sub LogMessage(ByVal Message As String, Optional ByVal LogFileName As String = "")
+        Dim LogFile As StreamWriter
+        If LogFileName.Length = 0 Then
+            LogFileName = Application.StartupPath & "\EventLog_" & Format(Now, "yyyy-MM-dd") & ".log"
+        End If
+        Try
+            LogFile = File.AppendText(LogFileName)
+            LogFile.WriteLine(Now)
+            LogFile.WriteLine(Message & ControlChars.CrLf)
+            LogFile.Close()
+        Catch ex As Exception
+        End Try
+    End Sub
+
+End Class
