@@ -8,7 +8,7 @@ Public Class fmStart
     Dim ftpPath As String = "ftp://127.0.0.1/server/"
     Dim Benutzer As String = "administrator"
     Dim PW As String = "<password>"
-    Dim pingstr As String = "192.168.115.52"
+    Dim pingstr As String = System.Configuration.ConfigurationManager.AppSettings("pingstr")
     Dim Logdatei As String
 
 

@@ -9,26 +9,6 @@ Imports System.Drawing.Printing
 Partial Public Class Optionen
     Inherits System.Windows.Forms.Form
 
-    Structure PanelNames
-
-        Public Netzwerkverbindung As String
-
-        Public Eingabehilfen As String
-        Public Programme As String
-        Public Display_Eigenschaften As String
-        Public Hardware_Assistenten As String
-        Public Eigenschaften_von_Internet As String
-        Public Regions_und_Sprachoptionen As String
-        Public GameControllers As String
-        Public Eigenschaften_von_Maus As String
-        Public SoundsAndAudio As String
-        Public Benutzerkonten As String
-        Public Energieoptionen As String
-        Public Systemeigenschaften As String
-        Public Telefon_und_Modemoptionen As String
-        Public Datum_und_Uhrzeit As String
-
-    End Structure
     Public pn As PanelNames
 
     Dim WithEvents con As New OleDbConnection
@@ -36,6 +16,8 @@ Partial Public Class Optionen
 
 
     Public PWOK As Boolean = False
+    Public Adminpasswort, Benutzerpasswort As String
+    Dim documentContents, stringToPrint As String
     Public User As New WindowsPrincipal(WindowsIdentity.GetCurrent())
 
 
@@ -395,7 +377,7 @@ Partial Public Class Optionen
 
     End Sub
 
-    Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
 
         ' 1. The number of characters that can be printed on a page is calcualted and assigned to charsOnPage
         ' 2. The number of lines printed on that page is calculated and assigned to linesPerPage
@@ -483,12 +465,37 @@ Partial Public Class Optionen
         Me.Close()
     End Sub
 
+    ''' <summary>
+    ''' Eine Geburtstags-E-Mail an jeden, der heute Geburtstag hat, mit E-Mail senden "Ja" und
+    ''' Adresse. Mit Vorschau wird nur nach "Ja" gesendet.
+    ''' </summary>
     Sub EMail_senden()
+        Dim Tabelle As New GebDataSet.GeburtstagDataTable
+        Dim Adapter As New GebDataSetTableAdapters.GeburtstagTableAdapter
+        Adapter.Fill(Tabelle)
 
+        For Each Zeile As GebDataSet.GeburtstagRow In Start.Heute(Tabelle)
+            If Zeile("E_Mail_senden").ToString = "Ja" AndAlso Zeile("E_Mail_Adresse").ToString <> "" Then
+                Dim Mail As New Net.Mail.MailMessage(TextBox6.Text, Zeile.E_Mail_Adresse, TextBox7.Text, _
+                    "Hallo " & Zeile.Vorname & "," & vbCrLf & vbCrLf & "alles Gute zum Geburtstag!")
+                If chb_Vorschau_vor_senden.Checked AndAlso _
+                    MsgBox("An: " & Mail.To.ToString & vbCrLf & "Betreff: " & Mail.Subject & vbCrLf & vbCrLf & Mail.Body & vbCrLf & vbCrLf & "Senden ?", vbQuestion + vbYesNo, "E-Mail Vorschau") <> MsgBoxResult.Yes Then
+                    Continue For
+                End If
+                Try
+                    Dim smtp As New Net.Mail.SmtpClient(TextBox2.Text, CInt(TextBox5.Text))
+                    smtp.Credentials = New Net.NetworkCredential(TextBox3.Text, TextBox4.Text)
+                    smtp.Send(Mail)
+                    LogMessage("Geburtstags-E-Mail an " & Zeile.E_Mail_Adresse & " gesendet", Logdatei)
+                Catch ex As Exception
+                    LogMessage("Geburtstags-E-Mail an " & Zeile.E_Mail_Adresse & " nicht gesendet: " & ex.Message, Logdatei)
+                End Try
+            End If
+        Next
     End Sub
 
     Sub PWDB_schreiben()
-        con.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & My.Application.Info.DirectoryPath & "\Geb.mdb"
+        con.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Start.DB
         cmd.Connection = con
 
 

@@ -88,6 +88,10 @@ Partial Public Class Optionen
         End If
 
         Me.PasswortTableAdapter.Fill(Me.GebDataSet.Passwort)
+        Adminpasswort = GebDataSet.Passwort(0).Administratorpasswort
+        Benutzerpasswort = GebDataSet.Passwort(0).Benutzerpasswort
+        PW.Adminpasswort = Adminpasswort
+        PW.Benutzerpasswort = Benutzerpasswort
 
     End Sub
 
