@@ -324,6 +324,7 @@ Partial Class Datenbearbeitung
         '
         'GeburtstagDataGridView
         '
+        Me.GeburtstagDataGridView.AllowUserToAddRows = False
         Me.GeburtstagDataGridView.AllowUserToOrderColumns = True
         Me.GeburtstagDataGridView.AutoGenerateColumns = False
         DataGridViewCellStyle8.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
