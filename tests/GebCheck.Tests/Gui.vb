@@ -14,7 +14,6 @@ Public Module Gui
     Public ReadOnly Meldungen As New List(Of String)
     Public ReadOnly Fehler As New List(Of Exception)
     Private ReadOnly Antworten As New List(Of Func(Of Form, Boolean))
-    Private Beschäftigt As Boolean
     Private ReadOnly Gesehen As New HashSet(Of Form)
     Private ReadOnly Bereit As New ManualResetEvent(False)
     Private Bote As Control
@@ -28,11 +27,11 @@ Public Module Gui
         AddHandler Application.ThreadException, Sub(s, e) Fehler.Add(e.Exception)
         Bote = New Control
         Bote.CreateControl()
-        Dim Wächter As New Windows.Forms.Timer With {.Interval = 100}
-        AddHandler Wächter.Tick, AddressOf Antworten_geben
-        Wächter.Start()
+        Wachen()
         Bereit.Set()
-        Application.Run()
+        Do ' Application.Exit, as the program calls it, ends only this round
+            Application.Run()
+        Loop
     End Sub
 
     ''' <summary>Runs the work on the forms' thread and waits for it; its error comes back here.</summary>
@@ -69,35 +68,43 @@ Public Module Gui
         End SyncLock
     End Sub
 
-    Private Sub Antworten_geben(ByVal sender As Object, ByVal e As EventArgs)
+    ' A timer does not tick again while its Tick runs, and an answer may open the next dialog:
+    ' so each tick hands over to a new timer first.
+    Private Sub Wachen()
+        Dim Wächter As New Windows.Forms.Timer With {.Interval = 100}
+        AddHandler Wächter.Tick, Sub()
+                                     Wächter.Dispose()
+                                     Wachen()
+                                     Antworten_geben()
+                                 End Sub
+        Wächter.Start()
+    End Sub
+
+    Private Sub Antworten_geben()
         Dim Dialog As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
         If Dialog Is Nothing Then Exit Sub
-        Dim Knöpfe() As Button = Feld(Of Button())(Dialog, "buttons")
+        Dim Knöpfe() As Button = Feld(Of Button())(Dialog, "buttons")?.Where(Function(b) b IsNot Nothing).ToArray()
         If Knöpfe IsNot Nothing AndAlso Gesehen.Add(Dialog) Then Meldungen.Add(Feld(Of String)(Dialog, "msgbox_text"))
         If Knöpfe IsNot Nothing AndAlso Knöpfe.Length = 1 Then
             Knöpfe(0).PerformClick()
             Exit Sub
         End If
+        Dim Antwort As Func(Of Form, Boolean)
         SyncLock Antworten
-            If Beschäftigt OrElse Antworten.Count = 0 Then Exit Sub
-            Dim Antwort As Func(Of Form, Boolean) = Antworten(0)
+            If Antworten.Count = 0 Then Exit Sub
+            Antwort = Antworten(0)
             Antworten.RemoveAt(0)
-            Beschäftigt = True
-            ' the answer runs from the message loop, so that a dialog it opens is answered as well
-            Bote.BeginInvoke(Sub()
-                                 Beschäftigt = False
-                                 Try
-                                     If Not Antwort(Dialog) Then
-                                         SyncLock Antworten
-                                             Antworten.Insert(0, Antwort)
-                                         End SyncLock
-                                     End If
-                                 Catch ex As Exception
-                                     Fehler.Add(ex)
-                                     Dialog.Close()
-                                 End Try
-                             End Sub)
         End SyncLock
+        Try
+            If Not Antwort(Dialog) Then
+                SyncLock Antworten
+                    Antworten.Insert(0, Antwort)
+                End SyncLock
+            End If
+        Catch ex As Exception
+            Fehler.Add(ex)
+            Dialog.Close()
+        End Try
     End Sub
 
     Private Function Feld(Of T)(ByVal Objekt As Object, ByVal Name As String) As T
@@ -120,7 +127,7 @@ Public Module Gui
     ''' <summary>Answers a message box with the button of that result.</summary>
     Public Function Knopf(ByVal Ergebnis As DialogResult) As Func(Of Form, Boolean)
         Return Function(f)
-                   Dim Treffer As Button = Feld(Of Button())(f, "buttons")?.FirstOrDefault(Function(b) b.DialogResult = Ergebnis)
+                   Dim Treffer As Button = Feld(Of Button())(f, "buttons")?.FirstOrDefault(Function(b) b IsNot Nothing AndAlso b.Text = Ergebnis.ToString())
                    Treffer?.PerformClick()
                    Return Treffer IsNot Nothing
                End Function
@@ -162,11 +169,8 @@ Public Module Gui
         Return c.Controls.Cast(Of Control).SelectMany(Function(k) {k}.Concat(Alle(k)))
     End Function
 
-    ''' <summary>
-    ''' Like a new start of the program: a fresh copy of Geb.mdb as Start.DB, no settings file, no
-    ''' log, new default instances of the forms. Returns the database file.
-    ''' </summary>
-    Public Function Neustart() As String
+    ''' <summary>Ends the program: its forms and their default instances are gone.</summary>
+    Public Sub Beenden()
         Ausführen(Sub()
                       For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
                           f.Dispose()
@@ -180,6 +184,14 @@ Public Module Gui
         End SyncLock
         Meldungen.Clear()
         Fehler.Clear()
+    End Sub
+
+    ''' <summary>
+    ''' Like a first start of the program: a fresh copy of Geb.mdb as Start.DB, no settings file,
+    ''' no log. Returns the database file.
+    ''' </summary>
+    Public Function Neustart() As String
+        Beenden()
         File.Delete(Path.Combine(Datenordner, "Einstellungen.xml"))
         File.Delete(Logdatei)
         Start.DB = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".mdb")
@@ -187,13 +199,57 @@ Public Module Gui
         Return Start.DB
     End Function
 
+    ''' <summary>Shows Optionen from the main window, does the work in it and closes it.</summary>
+    Public Sub In_Optionen(ByVal Fenster As Start, ByVal Arbeit As Action(Of Optionen), ByVal ParamArray Dialoge() As Func(Of Form, Boolean))
+        Antworte(Function(f)
+                     If Not TypeOf f Is Optionen Then Return False
+                     Arbeit(CType(f, Optionen))
+                     f.Close()
+                     Return True
+                 End Function)
+        Antworte(Dialoge)
+        Ausführen(Sub() Fenster.btnOptionen.PerformClick())
+    End Sub
+
+    ''' <summary>Answers a dialog with its OK button.</summary>
+    Public Function Ok() As Func(Of Form, Boolean)
+        Return Function(f)
+                   Dim Knopf As Button = Alle(f).OfType(Of Button).FirstOrDefault(Function(b) b.DialogResult = DialogResult.OK OrElse b.Text = "OK")
+                   Knopf?.PerformClick()
+                   Return Knopf IsNot Nothing
+               End Function
+    End Function
+
+    ''' <summary>Starts a program with System's own Process: Geb-Check's stand-in in stubs/ hides the name.</summary>
+    Public Function Prozess(ByVal Datei As String, ByVal Argumente As String) As Object
+        Dim Info As New ProcessStartInfo(Datei, Argumente) With {.UseShellExecute = False, .RedirectStandardOutput = True}
+        Return GetType(ProcessStartInfo).Assembly.GetType("System.Diagnostics.Process").GetMethod("Start", {GetType(ProcessStartInfo)}).Invoke(Nothing, {Info})
+    End Function
+
+    ''' <summary>
+    ''' Puts a desktop opener first on PATH that notes what it is asked to open; returns the file
+    ''' it writes to.
+    ''' </summary>
+    Public Function Öffner() As String
+        Dim Ordner As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString())
+        Directory.CreateDirectory(Ordner)
+        File.WriteAllText(Path.Combine(Ordner, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$*"" >> " & Ordner & "/geöffnet" & vbLf)
+        Prozess("chmod", "+x " & Ordner & "/xdg-open").WaitForExit()
+        Environment.SetEnvironmentVariable("PATH", Ordner & ":" & Environment.GetEnvironmentVariable("PATH"))
+        Return Path.Combine(Ordner, "geöffnet")
+    End Function
+
     ''' <summary>Opens the main window as Fehlerbehandlung.Main does.</summary>
     Public Function Hauptfenster() As Start
-        Return Lesen(Function()
-                         Dim Fenster As New Start
-                         Fenster.Show()
-                         Return Fenster
-                     End Function)
+        Dim Geladen As Boolean = False
+        Dim Fenster As Start = Lesen(Function()
+                                         Dim Neu As New Start
+                                         AddHandler Neu.Load, Sub() Geladen = True
+                                         Neu.Show()
+                                         Return Neu
+                                     End Function)
+        Warten(Function() Geladen)
+        Return Fenster
     End Function
 
     ''' <summary>Writes a birthday record through the program's own adapter.</summary>
