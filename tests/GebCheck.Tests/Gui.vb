@@ -133,13 +133,17 @@ Public Module Gui
                End Function
     End Function
 
-    ''' <summary>Types the password into the prompt PW and presses Enter.</summary>
-    Public Function Passwort(ByVal Text As String) As Func(Of Form, Boolean)
+    ''' <summary>Types the password into the prompt PW and presses OK, or the key given.</summary>
+    Public Function Passwort(ByVal Text As String, Optional ByVal Taste As Keys = Keys.None) As Func(Of Form, Boolean)
         Return Function(f)
                    Dim Abfrage As PW = TryCast(f, PW)
                    If Abfrage Is Nothing Then Return False
                    Abfrage.TextBox1.Text = Text
-                   Abfrage.btnOK.PerformClick()
+                   If Taste = Keys.None Then
+                       Abfrage.btnOK.PerformClick()
+                   Else
+                       GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Abfrage.TextBox1, {New KeyEventArgs(Taste)})
+                   End If
                    Return True
                End Function
     End Function
