@@ -40,7 +40,7 @@ Public Class fmStart
 
         'Inhalt Update-Verzeichnis prüfen und leeren
         For Each out As String In My.Computer.FileSystem.GetFiles(UpPath, FileIO.SearchOption.SearchAllSubDirectories, "*.*")
-            My.Computer.FileSystem.DeleteFile(out, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+            FileIO.FileSystem.DeleteFile(out, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
         Next
 
         LogMessage("auf Konnektivität prüfen", Logdatei)
@@ -156,7 +156,7 @@ Public Class fmStart
 
         Timer3.Enabled = False
         LogMessage("Starte Geb-Check.exe.", Logdatei)
-        Process.Start(AppPath & "Geb-Check.exe")
+        Process.Start(Path.Combine(Application.StartupPath, "Geb-Check.exe"))
 
         LogMessage("Update beendet.", Logdatei)
         Application.Exit()

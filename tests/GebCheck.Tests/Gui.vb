@@ -225,9 +225,13 @@ Public Module Gui
     End Function
 
     ''' <summary>Starts a program with System's own Process: Geb-Check's stand-in in stubs/ hides the name.</summary>
-    Public Function Prozess(ByVal Datei As String, ByVal Argumente As String) As Object
-        Dim Info As New ProcessStartInfo(Datei, Argumente) With {.UseShellExecute = False, .RedirectStandardOutput = True}
+    Public Function Prozess(ByVal Info As ProcessStartInfo) As Object
+        Info.UseShellExecute = False
         Return GetType(ProcessStartInfo).Assembly.GetType("System.Diagnostics.Process").GetMethod("Start", {GetType(ProcessStartInfo)}).Invoke(Nothing, {Info})
+    End Function
+
+    Public Function Prozess(ByVal Datei As String, ByVal Argumente As String) As Object
+        Return Prozess(New ProcessStartInfo(Datei, Argumente) With {.RedirectStandardOutput = True})
     End Function
 
     ''' <summary>
