@@ -240,7 +240,7 @@ Infos:
     End Sub
 
     Private Sub btn_Suchen_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Suchen.Click
-        GeburtstagBindingSource.MoveFirst()
+        If Durchlauf = 0 Then GeburtstagBindingSource.MoveFirst()
         'Das Like in Datagrid funktioniert über eine Durchlaufliste ( die Datensatz-id wird gespeichert und beim WiederAufruf wird diese mit der Datagrid-Zeilennummer verglichen.Entspricht z.Bsp. die id 13 der Datagrid-ZeilenNr 10, wird diese selektioniert und im Datagrid in den Focus gesetzt. Wurden 20 Treffer gefunden lautet die Durchlaufliste 13 18 22 30 32 ....
         Dim DurchlaufListe = From Zeile As DataGridViewRow In GeburtstagDataGridView.Rows() _
         Where Zeile.Cells(1).Value Like "*" & TextBox1.Text & "*" _
@@ -314,6 +314,10 @@ Infos:
         Else
             GeburtstagDataGridView.ReadOnly = True
         End If
+        ' Mono keeps the columns' own ReadOnly (set in the designer) when the grid is unlocked.
+        For Each Spalte As DataGridViewColumn In GeburtstagDataGridView.Columns
+            Spalte.ReadOnly = GeburtstagDataGridView.ReadOnly
+        Next
     End Sub
 
     Private Sub E_Mail_sendenComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E_Mail_sendenComboBox.SelectedIndexChanged
@@ -357,6 +361,11 @@ Infos:
             Timer1.Enabled = False
         End If
 
+    End Sub
+
+    Private Sub GeburtstagBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles GeburtstagBindingSource.ListChanged
+        ' Mono's BindingSource.AddNew leaves the position on the old record; Windows moves it to the new one.
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso GeburtstagBindingSource(e.NewIndex).IsNew Then GeburtstagBindingSource.Position = e.NewIndex
     End Sub
 
     Private Sub btn_Neuer_Datensatz_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Neuer_Datensatz.Click
