@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports Geb_Check
 Imports Programm = Geb_Check.My.MyProject
 
@@ -143,11 +142,10 @@ Public Class DatenbearbeitungTests
 
     ''' <summary>Types the text key by key into the search field, then Enter.</summary>
     Private Sub Suchen(ByVal d As Datenbearbeitung, ByVal Text As String)
-        Dim Taste As MethodInfo = GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance)
         d.TextBox1.Clear()
         For Each c As Char In Text & vbCr
             If c <> vbCr Then d.TextBox1.AppendText(c)
-            Taste.Invoke(d.TextBox1, {New KeyEventArgs(CType(AscW(Char.ToUpper(c)), Keys))})
+            Loslassen(d.TextBox1, CType(AscW(Char.ToUpper(c)), Keys))
         Next
     End Sub
 

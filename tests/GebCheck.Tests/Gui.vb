@@ -117,6 +117,11 @@ Public Module Gui
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Ziel, {EventArgs.Empty})
     End Sub
 
+    ''' <summary>Raises KeyUp on the control as a released key does.</summary>
+    Public Sub Loslassen(ByVal Ziel As Control, ByVal Taste As Keys)
+        GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Ziel, {New KeyEventArgs(Taste)})
+    End Sub
+
     ''' <summary>Types into a field as a user does: focus there, type, then focus leaves it.</summary>
     Public Sub Tippen(ByVal Feld As Control, ByVal Text As String)
         Feld.Focus()
@@ -142,7 +147,7 @@ Public Module Gui
                    If Taste = Keys.None Then
                        Abfrage.btnOK.PerformClick()
                    Else
-                       GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Abfrage.TextBox1, {New KeyEventArgs(Taste)})
+                       Loslassen(Abfrage.TextBox1, Taste)
                    End If
                    Return True
                End Function
