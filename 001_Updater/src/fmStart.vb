@@ -53,7 +53,6 @@ Public Class fmStart
             val = False
             LogMessage("Keine Verbindung zum Server. Update wird abgebrochen !", Logdatei)
             MsgBox("Keine Verbindung zum Server. Update wird abgebrochen !")
-            Timer2.Enabled = True
         End Try
 
 

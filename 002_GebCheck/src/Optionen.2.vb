@@ -285,7 +285,7 @@ Partial Public Class Optionen
 
             If sfd.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 LogMessage("Logdatei exportiert nach " & sfd.FileName, Logdatei)
-                File.Copy(My.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData & "\EventLog.log", sfd.FileName)
+                File.Copy(My.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData & "\EventLog.log", sfd.FileName, True)
             End If
         End If
 

@@ -139,6 +139,8 @@ Partial Public Class Optionen
             rb_EMail_Abschalten.Checked = True
             LogMessage("E-Mailfunktion automatisch deaktiviert", Fehlerbehandlung.Logdatei)
         End If
+        ' The settings of this window are saved here, also when it ends the program (restart, update).
+        Start.XMLWriter()
     End Sub
 
     Private Sub ComboBox2_Click(sender As Object, e As System.EventArgs) Handles ComboBox2.Click

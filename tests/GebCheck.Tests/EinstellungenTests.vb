@@ -100,15 +100,19 @@ Public Class EinstellungenTests
         File.Delete(BenutzerDB)
         Dim Fenster As Start = Hauptfenster()
         In_Optionen(Fenster, Sub(o)
+                                 o.TextBox11.Text = "/tmp/Ton.wav"
+                                 o.ComboBox2.Text = "5"
                                  Klicken(o.btn_Bearbeitung_freischalten)
                                  Klicken(o.rb_DB_fuer_Einzelnutzer)
                              End Sub, Passwort("admin"))
         Assert.Contains("Datenbank wird auf Benutzer-DB umgestellt! Neustart erforderlich !! Bis gleich...", Meldungen)
 
-        ' after the restart the program uses a copy of the program folder's file
+        ' after the restart the program uses a copy of the program folder's file, with the settings chosen before
         Beenden()
         Hauptfenster()
         Assert.Equal(BenutzerDB, Start.DB.Replace("\", "/"))
+        Assert.True(Lesen(Function() Programm.Forms.Optionen.rb_DB_fuer_Einzelnutzer.Checked))
+        Assert.Equal({"/tmp/Ton.wav", "5"}, Lesen(Function() {Programm.Forms.Optionen.TextBox11.Text, Programm.Forms.Optionen.ComboBox2.Text}))
         Eintragen("Neu", "Nele", #3/4/1990#, "Nein")
         Assert.Equal("Neu", Datensätze().Single().Nachname)
         Start.DB = Path.Combine(Programmordner, "Geb.mdb")

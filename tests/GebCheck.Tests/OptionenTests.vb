@@ -117,20 +117,25 @@ Public Class OptionenTests
         Dim Geöffnet As String = Öffner()
         Dim Fenster As Start = Hauptfenster()
         File.AppendAllText(Logdatei, String.Join(vbLf, Enumerable.Range(1, 150).Select(Function(i) "Zeile " & i)))
+        ' the copy goes over an existing file
         Dim Kopie As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".log")
+        File.WriteAllText(Kopie, "alt")
+        Dim Log_beim_Speichern As String = ""
         Dim Seiten As Integer = 0, Mehr As Boolean = True
         In_Optionen(Fenster, Sub(o)
                                  Klicken(o.btn_Log_öffnen)
                                  Klicken(o.btn_Log_speichern)
+                                 Log_beim_Speichern = File.ReadAllText(Logdatei)
                                  AddHandler o.PrintDocument1.PrintPage, Sub(s, e)
                                                                             Seiten += 1
                                                                             Mehr = e.HasMorePages
                                                                         End Sub
                                  Klicken(o.btn_Log_drucken)
-                             End Sub, Passwort("admin"), Passwort("admin"), Datei(Kopie), Passwort("admin"), Ok(),
+                             End Sub, Passwort("admin"), Passwort("admin"), Datei(Kopie), Knopf(DialogResult.OK), Passwort("admin"), Ok(),
                              Schließen(Of PrintPreviewDialog)(Function(d) Seiten > 0 AndAlso Not Mehr))
         Assert.Contains("/EventLog.log", File.ReadAllText(Geöffnet).Replace("\", "/"))
-        Assert.Contains("Zeile 150", File.ReadAllText(Kopie))
+        Assert.Contains("Zeile 150", Log_beim_Speichern)
+        Assert.Equal(Log_beim_Speichern, File.ReadAllText(Kopie))
         Assert.True(Seiten > 1, "Seiten: " & Seiten)
         Assert.Empty(Fehler)
     End Sub
@@ -179,13 +184,17 @@ Public Class OptionenTests
         Dim Geöffnet As String = Öffner()
         Dim Fenster As Start = Hauptfenster()
         Dim Titel As String = ""
+        Dim Symbol As Boolean
         In_Optionen(Fenster, Sub(o)
                                  o.ComboBox1.SelectedIndex = 0
                                  Klicken(o.btn_Systemf_starten)
                                  Titel = o.Text
+                                 Symbol = o.PictureBox1.Image IsNot Nothing
                                  Klicken(o.btn_Hilfe)
                              End Sub)
         Assert.Equal("ncpa.cpl", Titel)
+        Assert.True(Symbol)
+        Assert.Empty(Meldungen)
         Dim Aufrufe() As String = File.ReadAllLines(Geöffnet)
         Assert.Equal("control.exe ncpa.cpl", Aufrufe(0))
         Assert.EndsWith("/GebCheck.chm", Aufrufe(1).Trim())

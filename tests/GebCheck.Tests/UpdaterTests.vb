@@ -59,8 +59,9 @@ Public Class UpdaterTests
     End Sub
 
     ''' <summary>
-    ''' Runs Updater.exe from the copy until it ends, answering its message boxes with OK. Returns
-    ''' the texts that were on screen meanwhile (window and control texts).
+    ''' Runs Updater.exe from the copy until it ends, answering its message boxes with OK once they
+    ''' have been open for three seconds, as a user reads them. Returns the texts that were on
+    ''' screen meanwhile (window and control texts).
     ''' </summary>
     Private Function Updater_starten() As HashSet(Of String)
         Dim Gesehen As New HashSet(Of String)
@@ -70,11 +71,16 @@ Public Class UpdaterTests
         Info.EnvironmentVariables("MONO_IOMAP") = "all"
         Dim Lauf As Object = Prozess(Info)
         Dim Ende As Date = Now.AddSeconds(30)
+        Dim Gelesen As Date = Date.MaxValue
         Do Until Lauf.WaitForExit(200)
             If Now > Ende Then Throw New TimeoutException("Updater läuft noch")
             Dim Texte() As String = Xdotool("search --onlyvisible --name . getwindowname %@")
             Gesehen.UnionWith(Texte)
-            If Texte.Contains("OK") Then Xdotool("search --onlyvisible --name ^OK$ mousemove --window %1 5 5 click 1")
+            If Texte.Contains("OK") AndAlso Gelesen = Date.MaxValue Then Gelesen = Now.AddSeconds(3)
+            If Texte.Contains("OK") AndAlso Now > Gelesen Then
+                Xdotool("search --onlyvisible --name ^OK$ mousemove --window %1 5 5 click 1")
+                Gelesen = Date.MaxValue
+            End If
         Loop
         Return Gesehen
     End Function
@@ -121,6 +127,8 @@ Public Class UpdaterTests
         File.WriteAllText(Config, File.ReadAllText(Config).Replace("""127.0.0.1""", """kein Server"""))
         Assert.Contains("OK", Updater_starten())
         Assert.Contains("Keine Verbindung zum Server. Update wird abgebrochen !", File.ReadAllText(UpdaterLog))
+        ' the ping throws for that name: Geb-Check is still started once
+        Assert.Single(File.ReadAllLines(UpdaterLog), "Starte Geb-Check.exe.")
         Geb_Check_lief()
     End Sub
 
@@ -134,10 +142,10 @@ Public Class UpdaterTests
                                        End Function)
         Ausführen(Sub() Fenster.btnDetails.PerformClick())
         Assert.Equal("<- weniger", Lesen(Function() Fenster.btnDetails.Text))
-        Assert.True(Lesen(Function() Fenster.TreeView1.Top < Fenster.ClientSize.Height))
+        Warten(Function() Fenster.TreeView1.Top < Fenster.ClientSize.Height)
         Ausführen(Sub() Fenster.btnDetails.PerformClick())
         Assert.Equal("Mehr ->", Lesen(Function() Fenster.btnDetails.Text))
-        Assert.True(Lesen(Function() Fenster.ListBox1.Top >= Fenster.ClientSize.Height))
+        Warten(Function() Fenster.ListBox1.Top >= Fenster.ClientSize.Height)
         Ausführen(Sub() Fenster.Close())
     End Sub
 
