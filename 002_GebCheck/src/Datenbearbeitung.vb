@@ -320,6 +320,12 @@ Infos:
         Next
     End Sub
 
+    Private Sub GeburtstagDataGridView_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles GeburtstagDataGridView.CellEndEdit
+        ' Mono gives the focus to the first box (VornameTextBox) when the cell editor closes, then back
+        ' to the grid; the box's validation would write its old text over the first name just edited.
+        VornameTextBox.DataBindings("Text").ReadValue()
+    End Sub
+
     Private Sub E_Mail_sendenComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E_Mail_sendenComboBox.SelectedIndexChanged
         If E_Mail_sendenComboBox.Text = "Ja" Then
             Label10.Visible = True

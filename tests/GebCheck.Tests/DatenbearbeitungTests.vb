@@ -69,6 +69,11 @@ Public Class DatenbearbeitungTests
                            Zeile(d, "Alt")
                            Assert.False(g.BeginEdit(True))
                            Klicken(d.CheckBox1)
+                           g.CurrentCell = g.CurrentRow.Cells(2)
+                           g.BeginEdit(True)
+                           g.EditingControl.Text = "Olga"
+                           g.EndEdit()
+                           g.CurrentCell = g.CurrentRow.Cells(1)
                            g.BeginEdit(True)
                            g.EditingControl.Text = "Älter"
                            g.EndEdit()
@@ -77,7 +82,7 @@ Public Class DatenbearbeitungTests
                            Tippen(d.VornameTextBox, "Nora")
                            d.btn_Datensatz_speichern.PerformClick()
                        End Sub))
-        Assert.Equal("Älter/Otto Neu/Nora", Namen())
+        Assert.Equal("Älter/Olga Neu/Nora", Namen())
         Assert.Empty(Meldungen)
     End Sub
 
