@@ -69,14 +69,12 @@ Public Class DatenbearbeitungTests
                            Zeile(d, "Alt")
                            Assert.False(g.BeginEdit(True))
                            Klicken(d.CheckBox1)
-                           g.CurrentCell = g.CurrentRow.Cells(2)
-                           g.BeginEdit(True)
-                           g.EditingControl.Text = "Olga"
-                           g.EndEdit()
-                           g.CurrentCell = g.CurrentRow.Cells(1)
-                           g.BeginEdit(True)
-                           g.EditingControl.Text = "Älter"
-                           g.EndEdit()
+                           For Each Änderung In {(2, "Olga"), (1, "Älter")}
+                               g.CurrentCell = g.CurrentRow.Cells(Änderung.Item1)
+                               g.BeginEdit(True)
+                               g.EditingControl.Text = Änderung.Item2
+                               g.EndEdit()
+                           Next
                            Ausfüllen(d, "Neu", #7/8/1990#)
                            d.btn_Datensatz_speichern.PerformClick()
                            Tippen(d.VornameTextBox, "Nora")
