@@ -321,9 +321,12 @@ Infos:
     End Sub
 
     Private Sub GeburtstagDataGridView_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles GeburtstagDataGridView.CellEndEdit
-        ' Mono gives the focus to the first box (VornameTextBox) when the cell editor closes, then back
-        ' to the grid; the box's validation would write its old text over the first name just edited.
-        VornameTextBox.DataBindings("Text").ReadValue()
+        ' Mono leaves the record's bound boxes showing their old text after a cell edit, and a box
+        ' validated later (VornameTextBox, which Mono focuses when the cell editor closes, or any box
+        ' the user enters and leaves) would write it over the value just edited: each box reads it anew.
+        For Each Bindung As Binding In BindingContext(GeburtstagBindingSource).Bindings
+            Bindung.ReadValue()
+        Next
     End Sub
 
     Private Sub E_Mail_sendenComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles E_Mail_sendenComboBox.SelectedIndexChanged

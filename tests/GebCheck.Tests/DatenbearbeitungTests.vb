@@ -75,6 +75,7 @@ Public Class DatenbearbeitungTests
                                g.EditingControl.Text = Änderung.Item2
                                g.EndEdit()
                            Next
+                           Assert.Equal("Älter", d.NachnameTextBox.Text)
                            Ausfüllen(d, "Neu", #7/8/1990#)
                            d.btn_Datensatz_speichern.PerformClick()
                            Tippen(d.VornameTextBox, "Nora")
