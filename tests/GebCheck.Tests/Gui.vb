@@ -15,6 +15,7 @@ Public Module Gui
     Public ReadOnly Fehler As New List(Of Exception)
     Private ReadOnly Antworten As New List(Of Func(Of Form, Boolean))
     Private ReadOnly Gesehen As New HashSet(Of Form)
+    Private Gesichtet As Form
     Private ReadOnly Bereit As New ManualResetEvent(False)
     Private Bote As Control
 
@@ -69,20 +70,31 @@ Public Module Gui
     End Sub
 
     ' A timer does not tick again while its Tick runs, and an answer may open the next dialog:
-    ' so each tick hands over to a new timer first.
+    ' so each tick hands over to a new timer first. Once the answer is given, the newest timer
+    ' starts anew: else it may tick in the same round, before the answered dialog could close.
+    Private Wächter As Windows.Forms.Timer
+
     Private Sub Wachen()
-        Dim Wächter As New Windows.Forms.Timer With {.Interval = 100}
-        AddHandler Wächter.Tick, Sub()
-                                     Wächter.Dispose()
-                                     Wachen()
-                                     Antworten_geben()
-                                 End Sub
-        Wächter.Start()
+        Dim Dieser As New Windows.Forms.Timer With {.Interval = 100}
+        Wächter = Dieser
+        AddHandler Dieser.Tick, Sub()
+                                    Dieser.Dispose()
+                                    Wachen()
+                                    Antworten_geben()
+                                    Wächter.Stop()
+                                    Wächter.Start()
+                                End Sub
+        Dieser.Start()
     End Sub
 
     Private Sub Antworten_geben()
         Dim Dialog As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
-        If Dialog Is Nothing Then Exit Sub
+        ' Mono runs the timers while it maps a dialog's window, before the dialog takes input: so a
+        ' dialog is answered from the tick after the one that first saw it.
+        If Dialog Is Nothing OrElse Dialog IsNot Gesichtet Then
+            Gesichtet = Dialog
+            Exit Sub
+        End If
         Dim Knöpfe() As Button = Feld(Of Button())(Dialog, "buttons")?.Where(Function(b) b IsNot Nothing).ToArray()
         If Knöpfe IsNot Nothing AndAlso Gesehen.Add(Dialog) Then Meldungen.Add(Feld(Of String)(Dialog, "msgbox_text"))
         If Knöpfe IsNot Nothing AndAlso Knöpfe.Length = 1 Then
@@ -96,7 +108,9 @@ Public Module Gui
             Antworten.RemoveAt(0)
         End SyncLock
         Try
-            If Not Antwort(Dialog) Then
+            If Antwort(Dialog) Then
+                Gesichtet = Nothing
+            Else
                 SyncLock Antworten
                     Antworten.Insert(0, Antwort)
                 End SyncLock
@@ -250,6 +264,12 @@ Public Module Gui
         Prozess("chmod", "+x " & Ordner & "/xdg-open").WaitForExit()
         Environment.SetEnvironmentVariable("PATH", Ordner & ":" & Environment.GetEnvironmentVariable("PATH"))
         Return Path.Combine(Ordner, "geöffnet")
+    End Function
+
+    ''' <summary>What the opener was asked to open, once it has noted as many calls (20 s at most).</summary>
+    Public Function Aufgerufen(ByVal Notiz As String, Optional ByVal Anzahl As Integer = 1) As String()
+        Warten(Function() File.Exists(Notiz) AndAlso File.ReadAllLines(Notiz).Length >= Anzahl)
+        Return File.ReadAllLines(Notiz)
     End Function
 
     ''' <summary>Opens the main window as Fehlerbehandlung.Main does.</summary>

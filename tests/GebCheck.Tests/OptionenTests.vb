@@ -133,7 +133,7 @@ Public Class OptionenTests
                                  Klicken(o.btn_Log_drucken)
                              End Sub, Passwort("admin"), Passwort("admin"), Datei(Kopie), Knopf(DialogResult.OK), Passwort("admin"), Ok(),
                              Schließen(Of PrintPreviewDialog)(Function(d) Seiten > 0 AndAlso Not Mehr))
-        Assert.Contains("/EventLog.log", File.ReadAllText(Geöffnet).Replace("\", "/"))
+        Assert.Contains("/EventLog.log", Aufgerufen(Geöffnet)(0).Replace("\", "/"))
         Assert.Contains("Zeile 150", Log_beim_Speichern)
         Assert.Equal(Log_beim_Speichern, File.ReadAllText(Kopie))
         Assert.True(Seiten > 1, "Seiten: " & Seiten)
@@ -161,7 +161,7 @@ Public Class OptionenTests
         Assert.Equal({"Export", "Import"}, Datensätze().Select(Function(z) z.Nachname))
         Start.DB = Ausfuhr
         Assert.Equal("Export", Datensätze().Single().Nachname)
-        Assert.Contains(Path.GetFileName(DB), File.ReadAllText(Geöffnet))
+        Assert.Contains(Path.GetFileName(DB), Aufgerufen(Geöffnet)(0))
     End Sub
 
     <Fact>
@@ -195,9 +195,10 @@ Public Class OptionenTests
         Assert.Equal("ncpa.cpl", Titel)
         Assert.True(Symbol)
         Assert.Empty(Meldungen)
-        Dim Aufrufe() As String = File.ReadAllLines(Geöffnet)
-        Assert.Equal("control.exe ncpa.cpl", Aufrufe(0))
-        Assert.EndsWith("/GebCheck.chm", Aufrufe(1).Trim())
+        ' each call starts an opener of its own: they may note in either order
+        Dim Aufrufe() As String = Aufgerufen(Geöffnet, 2)
+        Assert.Contains("control.exe ncpa.cpl", Aufrufe)
+        Assert.Contains(Aufrufe, Function(z) z.Trim().EndsWith("/GebCheck.chm"))
         Assert.Contains("Hilfedatei gestartet", Log())
         Assert.Empty(Fehler)
     End Sub
@@ -224,7 +225,7 @@ Public Class OptionenTests
         Dim Geöffnet As String = Öffner()
         Dim Fenster As Start = Hauptfenster()
         In_Optionen(Fenster, Sub(o) Klicken(o.btn_Update))
-        Assert.Equal(Path.Combine(Application.StartupPath, "Updater.exe"), File.ReadAllText(Geöffnet).Trim().Replace("\", "/"))
+        Assert.Equal(Path.Combine(Application.StartupPath, "Updater.exe"), Aufgerufen(Geöffnet)(0).Trim().Replace("\", "/"))
         Assert.True(Lesen(Function() Fenster.IsDisposed))
         Assert.Contains("Manueller Update gestartet", Log())
     End Sub
