@@ -9,6 +9,28 @@ Public Class Datenbearbeitung
     Dim con As New OleDbConnection
     Dim cmd As New OleDbCommand
     Private Durchlauf = 0
+
+    Public Sub New()
+        InitializeComponent()
+        AddHandler GeburtsdatumDateTimePicker.DataBindings("Value").Format, AddressOf Leerwert_Format
+        AddHandler PrivatComboBox.DataBindings("Text").Format, AddressOf Leerwert_Format
+        AddHandler E_Mail_sendenComboBox.DataBindings("Text").Format, AddressOf Leerwert_Format
+    End Sub
+
+    ''' <summary>
+    ''' An empty field of a record, as a new record has (Mono): the picker keeps its date, as Windows
+    ''' leaves it (Mono threw, and the boxes bound after the picker kept the previous record's text),
+    ''' and a ComboBox selects nothing, so that a pick of any item from its list reaches the record.
+    ''' </summary>
+    Private Sub Leerwert_Format(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If Not IsDBNull(e.Value) Then Exit Sub
+        Dim Feld As Control = CType(sender, Binding).Control
+        If TypeOf Feld Is ComboBox Then
+            CType(Feld, ComboBox).SelectedIndex = -1
+        Else
+            e.Value = GeburtsdatumDateTimePicker.Value
+        End If
+    End Sub
     Private Sub Form1_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         con.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + (My.Application.Info.DirectoryPath & "\Geb.mdb")
 
@@ -374,7 +396,14 @@ Infos:
 
     Private Sub GeburtstagBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles GeburtstagBindingSource.ListChanged
         ' Mono's BindingSource.AddNew leaves the position on the old record; Windows moves it to the new one.
-        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso GeburtstagBindingSource(e.NewIndex).IsNew Then GeburtstagBindingSource.Position = e.NewIndex
+        If e.ListChangedType <> System.ComponentModel.ListChangedType.ItemAdded Then Exit Sub
+        If GeburtstagBindingSource(e.NewIndex).IsNew Then
+            GeburtstagBindingSource.Position = e.NewIndex
+        Else
+            ' The DataView reports a new record as added once more when it is committed; Mono's grid then
+            ' shows a second, empty row for it: the grid's rows are read anew, once the grid is done.
+            BeginInvoke(New MethodInvoker(Sub() GeburtstagBindingSource.ResetBindings(False)))
+        End If
     End Sub
 
     Private Sub btn_Neuer_Datensatz_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Neuer_Datensatz.Click

@@ -23,10 +23,12 @@ Public Class DatenbearbeitungTests
 
     Private Sub Ausfüllen(ByVal d As Datenbearbeitung, ByVal Nachname As String, ByVal Geburtsdatum As Date)
         d.btn_Neuer_Datensatz.PerformClick()
+        Assert.Equal("", d.NachnameTextBox.Text & d.VornameTextBox.Text)
         Tippen(d.NachnameTextBox, Nachname)
         Tippen(d.VornameTextBox, "Vera")
         Tippen(d.GeburtsdatumDateTimePicker, Geburtsdatum.ToShortDateString())
-        Tippen(d.PrivatComboBox, "Nein")
+        d.PrivatComboBox.Focus()
+        d.PrivatComboBox.SelectedItem = "Nein" ' picked from the list
         Tippen(d.E_Mail_sendenComboBox, "Nein")
     End Sub
 
@@ -80,7 +82,7 @@ Public Class DatenbearbeitungTests
                            d.btn_Datensatz_speichern.PerformClick()
                            Tippen(d.VornameTextBox, "Nora")
                            d.btn_Datensatz_speichern.PerformClick()
-                       End Sub))
+                       End Sub), Mit(Sub(d) Assert.Equal(2, d.GeburtstagDataGridView.RowCount)))
         Assert.Equal("Älter/Olga Neu/Nora", Namen())
         Assert.Empty(Meldungen)
     End Sub
@@ -124,7 +126,7 @@ Public Class DatenbearbeitungTests
                        End Sub))
         Assert.Equal({"Nicht alle Pflichtfelder ausgefüllt", "Nicht alle Pflichtfelder ausgefüllt"}, Meldungen)
         Dim z As GebDataSet.GeburtstagRow = Datensätze().Single()
-        Assert.Equal({"Mai", "Vera", "Ja", "vera@mai.de"}, {z.Nachname, z.Vorname, z.E_Mail_senden, z.E_Mail_Adresse})
+        Assert.Equal({"Mai", "Vera", "Nein", "Ja", "vera@mai.de"}, {z.Nachname, z.Vorname, z.Privat, z.E_Mail_senden, z.E_Mail_Adresse})
     End Sub
 
     <Fact>
