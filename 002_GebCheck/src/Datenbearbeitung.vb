@@ -125,7 +125,8 @@ Public Class Datenbearbeitung
 
     ''' <summary>
     ''' Only a mouse release raises this. btn_Neuer_Datensatz uses PerformClick, which raises Click
-    ''' alone, so this refill does not run on that path.
+    ''' alone, so this refill does not run on that path. The items selected here are written to the
+    ''' new record, as Windows does on EndEdit; Mono writes a list only when it is left.
     ''' </summary>
     Private Sub BindingNavigatorAddNewItem_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles BindingNavigatorAddNewItem.MouseUp
         If Optionen.rb_Alles_anzeigen.Checked Then
@@ -157,6 +158,8 @@ Public Class Datenbearbeitung
             E_Mail_sendenComboBox.Items.Add("Ja")
             E_Mail_sendenComboBox.SelectedIndex = 0
         End If
+        PrivatComboBox.DataBindings("Text").WriteValue()
+        E_Mail_sendenComboBox.DataBindings("Text").WriteValue()
     End Sub
     Dim löschen As Boolean = False
     Private Sub BindingNavigatorDeleteItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorDeleteItem.Click

@@ -82,8 +82,15 @@ Public Class DatenbearbeitungTests
                            d.btn_Datensatz_speichern.PerformClick()
                            Tippen(d.VornameTextBox, "Nora")
                            d.btn_Datensatz_speichern.PerformClick()
-                       End Sub), Mit(Sub(d) Assert.Equal(2, d.GeburtstagDataGridView.RowCount)))
-        Assert.Equal("Älter/Olga Neu/Nora", Namen())
+                           ' the navigator's "Neu hinzufügen" as the mouse presses it, the lists left as they show
+                           d.BindingNavigatorAddNewItem.PerformClick()
+                           GetType(ToolStripItem).GetMethod("OnMouseUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(d.BindingNavigatorAddNewItem, {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
+                           Tippen(d.NachnameTextBox, "Wal")
+                           Tippen(d.VornameTextBox, "Walter")
+                           d.btn_Datensatz_speichern.PerformClick()
+                       End Sub), Mit(Sub(d) Assert.Equal(3, d.GeburtstagDataGridView.RowCount)))
+        Assert.Equal("Älter/Olga Neu/Nora Wal/Walter", Namen())
+        Assert.Equal("Nein Nein", String.Join(" ", Datensätze().Last().Privat, Datensätze().Last().E_Mail_senden))
         Assert.Empty(Meldungen)
     End Sub
 
