@@ -90,7 +90,8 @@ Public Class DatenbearbeitungTests
                            d.btn_Datensatz_speichern.PerformClick()
                        End Sub), Mit(Sub(d) Assert.Equal(3, d.GeburtstagDataGridView.RowCount)))
         Assert.Equal("Älter/Olga Neu/Nora Wal/Walter", Namen())
-        Assert.Equal("Nein Nein", String.Join(" ", Datensätze().Last().Privat, Datensätze().Last().E_Mail_senden))
+        Dim z As GebDataSet.GeburtstagRow = Datensätze().Last()
+        Assert.Equal({"Nein", "Nein"}, {z.Privat, z.E_Mail_senden})
         Assert.Empty(Meldungen)
     End Sub
 
