@@ -6,8 +6,8 @@ Public Class fmStart
     Dim AppPath As String = Application.StartupPath & "\"
     Dim UpPath As String = Application.StartupPath & "\Update\"
     Dim ftpPath As String = "ftp://127.0.0.1/server/"
-    Dim Benutzer As String = "administrator"
-    Dim PW As String = "<password>"
+    Dim Benutzer As String = System.Configuration.ConfigurationManager.AppSettings("Benutzer")
+    Dim PW As String = System.Configuration.ConfigurationManager.AppSettings("PW")
     Dim pingstr As String = System.Configuration.ConfigurationManager.AppSettings("pingstr")
     Dim Logdatei As String
 
@@ -23,7 +23,7 @@ Public Class fmStart
         Timer1.Enabled = False
         Dim ende As Boolean = False
         Dim zeile As String
-        Dim Reader As System.IO.StreamReader
+        Dim Reader As System.IO.StreamReader = Nothing
         Dim reqFTPServer As System.Net.FtpWebRequest = WebRequest.Create(ftpPath)
         Dim cnt As Integer = 0
         lb1.Items.Clear()
@@ -49,10 +49,8 @@ Public Class fmStart
         Try
             val = My.Computer.Network.Ping(pingstr, 1000)
         Catch
-            'Fehlermeldung
+            'Fehlermeldung folgt unten wie bei einem Ping ohne Antwort
             val = False
-            LogMessage("Keine Verbindung zum Server. Update wird abgebrochen !", Logdatei)
-            MsgBox("Keine Verbindung zum Server. Update wird abgebrochen !")
         End Try
 
 
@@ -103,8 +101,8 @@ Public Class fmStart
                     result = fininfoup.Length
                     Dim fininfolo As New System.IO.FileInfo(AppPath & lb1.Items(cnt))
                     Dim newResult As Long = fininfolo.Length
-                    If result <> newResult Then
-                        'lb2 = Lokale Dateien mit anderer Dateilänge
+                    If result <> newResult OrElse Not File.ReadAllBytes(UpPath & lb1.Items(cnt)).SequenceEqual(File.ReadAllBytes(AppPath & lb1.Items(cnt))) Then
+                        'lb2 = Lokale Dateien mit anderer Dateilänge oder anderem Inhalt
                         lb2.Items.Add(lb1.Items(cnt))
                         TreeView1.Nodes.Add(lb1.Items(cnt))
                     End If
@@ -132,6 +130,7 @@ Public Class fmStart
                     LogMessage("Keine Aktion nötig.", Logdatei)
                 End If
             Catch ex As Exception
+                If Reader IsNot Nothing Then Reader.Close()
                 MsgBox(Err.Number & (ex.Message & ex.StackTrace.ToString))
                 Timer2.Enabled = True
             End Try

@@ -45,7 +45,7 @@ Public Class UpdaterTests
     End Sub
 
     Private Sub FTP_Server()
-        Dim Info As New ProcessStartInfo("/usr/bin/python3", "-m pyftpdlib -i 127.0.0.1 -p 21 -u administrator -P <password> -d """ & Path.GetDirectoryName(Server) & """") With {.RedirectStandardError = True}
+        Dim Info As New ProcessStartInfo("/usr/bin/python3", "-m pyftpdlib -i 127.0.0.1 -p 21 -u administrator -P geheim -d """ & Path.GetDirectoryName(Server) & """") With {.RedirectStandardError = True}
         Prozess(Info).BeginErrorReadLine()
         Warten(Function()
                    Try
@@ -102,12 +102,19 @@ Public Class UpdaterTests
         File.WriteAllText(Path.Combine(Server, "Neu.txt"), "neu")
         File.WriteAllText(Path.Combine(Server, "Updater.exe"), "neuer Updater")
         File.Copy(Path.Combine(Kopie, "Geb.mdb"), Path.Combine(Server, "Geb.mdb"))
+        ' changed, but as long as before
+        File.WriteAllText(Path.Combine(Kopie, "Alt.txt"), "alt")
+        File.WriteAllText(Path.Combine(Server, "Alt.txt"), "neu")
+        ' the login comes from the settings
+        Dim Config As String = Path.Combine(Kopie, "Updater.exe.config")
+        File.WriteAllText(Config, File.ReadAllText(Config).Replace("&lt;password&gt;", "geheim"))
         FTP_Server()
         Dim Gesehen As HashSet(Of String) = Updater_starten()
         Assert.Contains("Aktualisierung fertig ", Gesehen)
         Assert.DoesNotContain("OK", Gesehen)
         Assert.Equal("neu", File.ReadAllText(Path.Combine(Kopie, "Neu.txt")))
         Assert.Equal("neuer Updater", File.ReadAllText(Path.Combine(Kopie, "DL_Updater.exe")))
+        Assert.Equal("neu", File.ReadAllText(Path.Combine(Kopie, "Alt.txt")))
         Assert.Contains("Datei Updater.exe im Download.", File.ReadAllText(UpdaterLog))
         Assert.DoesNotContain("Geb.mdb", File.ReadAllText(UpdaterLog))
         Geb_Check_lief()
