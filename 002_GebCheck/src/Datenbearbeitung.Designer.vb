@@ -805,7 +805,7 @@ Partial Class Datenbearbeitung
         Me.GeburtsdatumDateTimePicker.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GeburtsdatumDateTimePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.GeburtsdatumDateTimePicker.Location = New System.Drawing.Point(164, 104)
-        Me.GeburtsdatumDateTimePicker.MaxDate = New Date(2020, 12, 31, 0, 0, 0, 0)
+        Me.GeburtsdatumDateTimePicker.MaxDate = New Date(9998, 12, 31, 0, 0, 0, 0)
         Me.GeburtsdatumDateTimePicker.MinDate = New Date(1900, 1, 1, 0, 0, 0, 0)
         Me.GeburtsdatumDateTimePicker.Name = "GeburtsdatumDateTimePicker"
         Me.GeburtsdatumDateTimePicker.Size = New System.Drawing.Size(218, 26)

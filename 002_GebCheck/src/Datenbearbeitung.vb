@@ -273,7 +273,7 @@ Infos:
         If DurchlaufListe Is Nothing OrElse DurchlaufListe.Count = 0 Then
             MessageBox.Show("Nichts gefunden")
             Exit Sub
-        Else
+        ElseIf Durchlauf < DurchlaufListe.Count Then
             'Row markieren und ins Focus setzen
             GeburtstagDataGridView.Rows(DurchlaufListe(Durchlauf)).Selected = True
             GeburtstagDataGridView.Focus()

@@ -121,9 +121,9 @@ Partial Public Class Optionen
         ' checked again before closing.
         E_Maileinstellung_OK = False
 
-        ' TextBox5 is prefilled with "25" whenever any field was blank, so it no longer counts as
-        ' blank on the next activation.
-        TextBox5.Text = "25"
+        ' A blank TextBox5 is prefilled with "25", so it no longer counts as blank on the next
+        ' activation; a port already entered stays.
+        If TextBox5.Text = "" Then TextBox5.Text = "25"
     End Sub
 
     Private Sub Optionen_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
@@ -143,9 +143,8 @@ Partial Public Class Optionen
         Start.XMLWriter()
     End Sub
 
-    Private Sub ComboBox2_Click(sender As Object, e As System.EventArgs) Handles ComboBox2.Click
-        ' Click fires before a new item is picked, so this logs the item selected at the moment of
-        ' the click.
+    Private Sub ComboBox2_SelectionChangeCommitted(sender As Object, e As System.EventArgs) Handles ComboBox2.SelectionChangeCommitted
+        ' Raised once the user has picked an item, so this logs the new item.
         LogMessage("Zeit für Automatische Ausblendung auf " & ComboBox2.SelectedItem & " Sekunden eingestellt.", Fehlerbehandlung.Logdatei)
     End Sub
 
@@ -158,6 +157,7 @@ Partial Public Class Optionen
             key.SetValue(My.Application.Info.AssemblyName, Application.ExecutablePath)
             LogMessage("Programm zu Autostart hinzugefügt", Fehlerbehandlung.Logdatei)
         End If
+        key.Close()
 
     End Sub
 
@@ -167,6 +167,7 @@ Partial Public Class Optionen
         ' Passing False means a missing entry raises no error, so the message is logged either
         ' way.
         key.DeleteValue(My.Application.Info.AssemblyName, False)
+        key.Close()
         LogMessage("Programm aus Autostart entfernt", Fehlerbehandlung.Logdatei)
     End Sub
 

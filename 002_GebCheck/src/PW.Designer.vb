@@ -49,7 +49,7 @@ Partial Class PW
         '
         'btnOK
         '
-        Me.btnOK.AccessibleRole = System.Windows.Forms.AccessibleRole.TitleBar
+        Me.btnOK.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
         Me.btnOK.Image = CType(resources.GetObject("btnOK.Image"), System.Drawing.Image)
         Me.btnOK.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.btnOK.Location = New System.Drawing.Point(29, 58)

@@ -144,14 +144,14 @@ Public Class DatenbearbeitungTests
         Globalization.CultureInfo.DefaultThreadCurrentCulture = New Globalization.CultureInfo("de-DE")
         Try
             Bearbeiten(Mit(Sub(d)
-                               Tippen(d.GeburtsdatumDateTimePicker, "08.07.1990")
+                               Tippen(d.GeburtsdatumDateTimePicker, "08.07.2023")
                                d.btn_Datensatz_speichern.PerformClick()
                            End Sub))
-            Bearbeiten(Mit(Sub(d) Assert.Equal(#7/8/1990#, d.GeburtsdatumDateTimePicker.Value)))
+            Bearbeiten(Mit(Sub(d) Assert.Equal(#7/8/2023#, d.GeburtsdatumDateTimePicker.Value)))
         Finally
             Globalization.CultureInfo.DefaultThreadCurrentCulture = Nothing
         End Try
-        Assert.Equal(#7/8/1990#, Datensätze().Single().Geburtsdatum)
+        Assert.Equal(#7/8/2023#, Datensätze().Single().Geburtsdatum)
     End Sub
 
     ''' <summary>Types the text key by key into the search field, then Enter.</summary>

@@ -93,11 +93,17 @@ Public Class OptionenTests
         Neustart()
         Dim Fenster As Start = Hauptfenster()
         Dim Felder As Func(Of Optionen, TextBox()) = Function(o) {o.TextBox2, o.TextBox3, o.TextBox4, o.TextBox5, o.TextBox6, o.TextBox7}
+        Dim Port As String = Nothing
         In_Optionen(Fenster, Sub(o)
                                  o.TextBox2.Text = "127.0.0.1"
+                                 o.TextBox5.Text = "8025"
                                  Klicken(o.btn_Übernehmen)
+                                 ' back from the message the window is activated again
+                                 GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(o, {EventArgs.Empty})
+                                 Port = o.TextBox5.Text
                                  o.rb_EMail_Anschalten.Checked = True
                              End Sub)
+        Assert.Equal("8025", Port)
         ' incomplete settings are cleared when Optionen closes
         Assert.True(Lesen(Function() Felder(Programm.Forms.Optionen).All(Function(t) t.Text = "") AndAlso Programm.Forms.Optionen.rb_EMail_Abschalten.Checked))
 
@@ -206,16 +212,18 @@ Public Class OptionenTests
     <Fact>
     Public Sub O5_Autostart_schreibt_und_entfernt_den_Run_Eintrag()
         Neustart()
-        Dim Run As RegistryKey = Registry.CurrentUser.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run")
+        ' each read opens the key anew, as another program does: Mono's older handle misses what a closed one wrote
+        Dim Run As Func(Of RegistryKey) = Function() Registry.CurrentUser.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run")
+        Run().Close()
         Dim Fenster As Start = Hauptfenster()
         Dim Eingetragen As Object = Nothing
         In_Optionen(Fenster, Sub(o)
                                  Klicken(o.rb_Autostart_ein)
-                                 Eingetragen = Run.GetValue("Geb-Check")
+                                 Eingetragen = Run().GetValue("Geb-Check")
                                  Klicken(o.rb_Autostart_aus)
                              End Sub)
         Assert.Equal(Application.ExecutablePath, Eingetragen)
-        Assert.Null(Run.GetValue("Geb-Check"))
+        Assert.Null(Run().GetValue("Geb-Check"))
     End Sub
 
     <Fact>
