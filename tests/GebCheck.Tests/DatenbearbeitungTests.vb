@@ -41,7 +41,7 @@ Public Class DatenbearbeitungTests
     End Function
 
     <Fact>
-    Public Sub D1_Liste_und_Info_folgen_dem_Status_ohne_Datensätze_erst_Neuer_Datensatz()
+    Public Sub Liste_und_Info_folgen_dem_Status_ohne_Datensätze_erst_Neuer_Datensatz()
         Neustart()
         Bearbeiten(Mit(Sub(d)
                            Assert.False(d.NachnameTextBox.Enabled OrElse d.CheckBox1.Enabled)
@@ -63,7 +63,7 @@ Public Class DatenbearbeitungTests
     End Sub
 
     <Fact>
-    Public Sub D2_D3_Geänderte_Datensätze_auch_ein_eben_neuer_stehen_in_der_Datei()
+    Public Sub Geänderte_Datensätze_auch_ein_eben_neuer_stehen_in_der_Datei()
         Neustart()
         Eintragen("Alt", "Otto", #1/2/1960#, "Nein")
         Bearbeiten(Mit(Sub(d)
@@ -96,7 +96,7 @@ Public Class DatenbearbeitungTests
     End Sub
 
     <Fact>
-    Public Sub D4_Gelöschte_Datensätze_auch_ein_eben_neuer_fehlen_in_der_Datei()
+    Public Sub Gelöschte_Datensätze_auch_ein_eben_neuer_fehlen_in_der_Datei()
         Neustart()
         Eintragen("Eins", "Ede", #1/2/1960#, "Nein")
         Eintragen("Zwei", "Zoe", #2/3/1970#, "Nein")
@@ -119,7 +119,7 @@ Public Class DatenbearbeitungTests
     End Sub
 
     <Fact>
-    Public Sub D5_Ohne_Pflichtfeld_kein_Speichern()
+    Public Sub Ohne_Pflichtfeld_kein_Speichern()
         Neustart()
         Bearbeiten(Mit(Sub(d)
                            Ausfüllen(d, "", #7/8/1990#)
@@ -164,7 +164,7 @@ Public Class DatenbearbeitungTests
     End Sub
 
     <Fact>
-    Public Sub D6_Suche_nach_Nachname_mit_Weitersuchen()
+    Public Sub Suche_nach_Nachname_mit_Weitersuchen()
         Neustart()
         For Each Name As String In {"Albers", "Berger", "Meier", "Bergmann"}
             Eintragen(Name, "X", #1/1/1970#, "Nein")

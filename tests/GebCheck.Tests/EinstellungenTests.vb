@@ -15,7 +15,7 @@ Public Class EinstellungenTests
     End Sub
 
     <Fact>
-    Public Sub G2_Geburtstagsmail_geht_nach_der_Vorschau_an_den_SMTP_Server()
+    Public Sub Geburtstagsmail_geht_nach_der_Vorschau_an_den_SMTP_Server()
         Neustart()
         Eintragen("Adler", "Anna", Today.AddYears(-30), "Nein", "anna@firma.de")
         Eintragen("Ohne", "Otto", Today.AddYears(-31), "Nein")
@@ -37,7 +37,7 @@ Public Class EinstellungenTests
     End Sub
 
     <Fact>
-    Public Sub G2_Vorschau_Nein_sendet_nicht_und_ein_Fehler_wird_geloggt()
+    Public Sub Vorschau_Nein_sendet_nicht_und_ein_Fehler_wird_geloggt()
         Neustart()
         Eintragen("Adler", "Anna", Today.AddYears(-30), "Ja", "anna@firma.de")
         Eintragen("Berg", "Bert", Today.AddYears(-40), "Nein", "bert@firma.de")
@@ -51,7 +51,7 @@ Public Class EinstellungenTests
     End Sub
 
     <Fact>
-    Public Sub G2_Automatische_Ausblendung_schließt_das_Hauptfenster_nach_den_Sekunden()
+    Public Sub Automatische_Ausblendung_schließt_das_Hauptfenster_nach_den_Sekunden()
         Neustart()
         Ausführen(Sub()
                       Programm.Forms.Optionen.rb_Auto_Ausblenden_An.Checked = True
@@ -64,7 +64,7 @@ Public Class EinstellungenTests
     End Sub
 
     <Fact>
-    Public Sub G3_Einstellungen_sind_nach_dem_Neustart_wieder_da()
+    Public Sub Einstellungen_sind_nach_dem_Neustart_wieder_da()
         Neustart()
         Dim Fenster As Start = Hauptfenster()
         In_Optionen(Fenster, Sub(o)
@@ -94,7 +94,7 @@ Public Class EinstellungenTests
     End Sub
 
     <Fact>
-    Public Sub O6_Benutzer_DB_gilt_nach_dem_Neustart_und_beginnt_als_Kopie()
+    Public Sub Benutzer_DB_gilt_nach_dem_Neustart_und_beginnt_als_Kopie()
         Neustart()
         Dim BenutzerDB As String = Path.Combine(Datenordner, "Geb.mdb")
         File.Delete(BenutzerDB)

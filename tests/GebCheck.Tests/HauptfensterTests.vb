@@ -8,7 +8,7 @@ Public Class HauptfensterTests
     End Function
 
     <Fact>
-    Public Sub G1_Liste_der_Geburtstage_von_heute_folgt_dem_Status()
+    Public Sub Liste_der_Geburtstage_von_heute_folgt_dem_Status()
         Neustart()
         Eintragen("Dienst", "Anna", Today.AddYears(-30), "Nein")
         Eintragen("Privat", "Paul", Today.AddYears(-40), "Ja")
@@ -30,7 +30,7 @@ Public Class HauptfensterTests
     End Sub
 
     <Fact>
-    Public Sub G4_Suche_im_Hauptfenster_öffnet_Datenbearbeitung_beim_Treffer()
+    Public Sub Suche_im_Hauptfenster_öffnet_Datenbearbeitung_beim_Treffer()
         Neustart()
         Eintragen("Albers", "Hans", #5/1/1970#, "Nein")
         Eintragen("Berger", "Eva", #6/2/1980#, "Nein")

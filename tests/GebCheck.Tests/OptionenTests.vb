@@ -9,7 +9,7 @@ Public Class OptionenTests
     End Function
 
     <Fact>
-    Public Sub P1_O1_Status_Privat_und_Alles_nur_mit_Passwort()
+    Public Sub Status_Privat_und_Alles_nur_mit_Passwort()
         Neustart()
         Dim Fenster As Start = Hauptfenster()
         Dim Nach_falschem, Nach_Enter As Boolean
@@ -29,7 +29,7 @@ Public Class OptionenTests
     End Sub
 
     <Fact>
-    Public Sub O10_Passwörter_ändern_und_nach_dem_Neustart_prüfen()
+    Public Sub Passwörter_ändern_und_nach_dem_Neustart_prüfen()
         Neustart()
         Dim Fenster As Start = Hauptfenster()
         In_Optionen(Fenster, Sub(o)
@@ -66,7 +66,7 @@ Public Class OptionenTests
     End Sub
 
     <Fact>
-    Public Sub O2_Sound_nur_mit_vorhandener_Datei()
+    Public Sub Sound_nur_mit_vorhandener_Datei()
         Neustart()
         Dim Fenster As Start = Hauptfenster()
         Dim Ohne_Datei, Mit_Datei As Boolean
@@ -89,7 +89,7 @@ Public Class OptionenTests
     End Sub
 
     <Fact>
-    Public Sub O4_Maileinstellungen_nur_vollständig()
+    Public Sub Maileinstellungen_nur_vollständig()
         Neustart()
         Dim Fenster As Start = Hauptfenster()
         Dim Felder As Func(Of Optionen, TextBox()) = Function(o) {o.TextBox2, o.TextBox3, o.TextBox4, o.TextBox5, o.TextBox6, o.TextBox7}
@@ -118,7 +118,7 @@ Public Class OptionenTests
     End Sub
 
     <Fact>
-    Public Sub O8_Logdatei_öffnen_speichern_und_drucken()
+    Public Sub Logdatei_öffnen_speichern_und_drucken()
         Neustart()
         Dim Geöffnet As String = Öffner()
         Dim Fenster As Start = Hauptfenster()
@@ -147,7 +147,7 @@ Public Class OptionenTests
     End Sub
 
     <Fact>
-    Public Sub O9_Datenbank_exportieren_importieren_öffnen()
+    Public Sub Datenbank_exportieren_importieren_öffnen()
         Dim DB As String = Neustart()
         Dim Geöffnet As String = Öffner()
         Eintragen("Export", "Erik", #1/1/1980#, "Nein")
@@ -171,7 +171,7 @@ Public Class OptionenTests
     End Sub
 
     <Fact>
-    Public Sub O11_Info_zeigt_Log_Version_Rechner_und_Benutzer()
+    Public Sub Info_zeigt_Log_Version_Rechner_und_Benutzer()
         Neustart()
         Dim Fenster As Start = Hauptfenster()
         Dim Angaben() As String = Nothing
@@ -185,7 +185,7 @@ Public Class OptionenTests
     End Sub
 
     <Fact>
-    Public Sub O12_O14_Systemfunktion_und_Hilfe_gehen_an_den_Öffner()
+    Public Sub Systemfunktion_und_Hilfe_gehen_an_den_Öffner()
         Neustart()
         Dim Geöffnet As String = Öffner()
         Dim Fenster As Start = Hauptfenster()
@@ -210,7 +210,7 @@ Public Class OptionenTests
     End Sub
 
     <Fact>
-    Public Sub O5_Autostart_schreibt_und_entfernt_den_Run_Eintrag()
+    Public Sub Autostart_schreibt_und_entfernt_den_Run_Eintrag()
         Neustart()
         ' each read opens the key anew, as another program does: Mono's older handle misses what a closed one wrote
         Dim Run As Func(Of RegistryKey) = Function() Registry.CurrentUser.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run")
@@ -227,7 +227,7 @@ Public Class OptionenTests
     End Sub
 
     <Fact>
-    Public Sub O13_Manuelles_Update_startet_den_Updater_und_beendet_Geb_Check()
+    Public Sub Manuelles_Update_startet_den_Updater_und_beendet_Geb_Check()
         Neustart()
         ' the tests run in the test host's folder, where no Updater.exe lies: the start goes to the opener
         Dim Geöffnet As String = Öffner()

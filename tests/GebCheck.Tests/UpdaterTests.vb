@@ -98,7 +98,7 @@ Public Class UpdaterTests
     End Sub
 
     <Fact>
-    Public Sub U1_Update_holt_neue_und_geänderte_Dateien_und_startet_Geb_Check()
+    Public Sub Update_holt_neue_und_geänderte_Dateien_und_startet_Geb_Check()
         File.WriteAllText(Path.Combine(Server, "Neu.txt"), "neu")
         File.WriteAllText(Path.Combine(Server, "Updater.exe"), "neuer Updater")
         File.Copy(Path.Combine(Kopie, "Geb.mdb"), Path.Combine(Server, "Geb.mdb"))
@@ -128,7 +128,7 @@ Public Class UpdaterTests
     End Sub
 
     <Fact>
-    Public Sub U2_Server_nicht_erreichbar_meldet_und_startet_Geb_Check()
+    Public Sub Server_nicht_erreichbar_meldet_und_startet_Geb_Check()
         ' a server name that resolves nowhere, and no name server is asked for it
         Dim Config As String = Path.Combine(Kopie, "Updater.exe.config")
         File.WriteAllText(Config, File.ReadAllText(Config).Replace("""127.0.0.1""", """kein Server"""))
@@ -140,7 +140,7 @@ Public Class UpdaterTests
     End Sub
 
     <Fact>
-    Public Sub U3_Mehr_zeigt_die_Listen_und_weniger_verbirgt_sie()
+    Public Sub Mehr_zeigt_die_Listen_und_weniger_verbirgt_sie()
         Dim Fenster As fmStart = Lesen(Function()
                                            Dim f As New fmStart
                                            f.Show()
