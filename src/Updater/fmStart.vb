@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Net
 
 Public Class fmStart
-    Dim lb1 As New ListBox, lb2 As New ListBox, lb3 As New ListBox, lb4 As New ListBox, lb5 As New ListBox, lb6 As New ListBox
+    Dim lbVorhanden As New ListBox, lbDownload As New ListBox
     Dim AppPath As String = Application.StartupPath & "\"
     Dim UpPath As String = Application.StartupPath & "\Update\"
     Dim ftpPath As String = "ftp://127.0.0.1/server/"
@@ -12,22 +12,20 @@ Public Class fmStart
     Dim Logdatei As String
 
 
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub fmStart_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Logdatei = My.Computer.FileSystem.SpecialDirectories.CurrentUserApplicationData & "\EventLog.log"
         Label4.Text = "Prüfe auf neue Version....."
         Timer1.Enabled = True
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        Dim result As Long
         Timer1.Enabled = False
-        Dim ende As Boolean = False
         Dim zeile As String
         Dim Reader As System.IO.StreamReader = Nothing
         Dim reqFTPServer As System.Net.FtpWebRequest = WebRequest.Create(ftpPath)
         Dim cnt As Integer = 0
-        lb1.Items.Clear()
-        lb2.Items.Clear()
+        lbVorhanden.Items.Clear()
+        lbDownload.Items.Clear()
         ListBox1.Items.Clear()
         ListBox2.Items.Clear()
         TreeView1.Nodes.Clear()
@@ -65,10 +63,10 @@ Public Class fmStart
                 Do While zeile IsNot Nothing
                     If zeile <> "." And zeile <> ".." AndAlso IsPlainFileName(zeile) Then
                         If My.Computer.FileSystem.FileExists(AppPath & zeile) Then
-                            lb1.Items.Add(zeile)
+                            lbVorhanden.Items.Add(zeile)
                             ListBox2.Items.Add(zeile)
                         Else
-                            lb2.Items.Add(zeile)
+                            lbDownload.Items.Add(zeile)
                             TreeView1.Nodes.Add(zeile)
                         End If
                         ListBox1.Items.Add(zeile)
@@ -80,47 +78,45 @@ Public Class fmStart
                 reqFTPServer = Nothing
 
                 cnt = 0
-                If lb2.Items.Count Then
-                    Do While cnt < lb2.Items.Count
-                        My.Computer.Network.DownloadFile(ftpPath & lb2.Items(cnt), UpPath & lb2.Items(cnt), Benutzer, PW)
+                If lbDownload.Items.Count Then
+                    Do While cnt < lbDownload.Items.Count
+                        My.Computer.Network.DownloadFile(ftpPath & lbDownload.Items(cnt), UpPath & lbDownload.Items(cnt), Benutzer, PW)
                         cnt = cnt + 1
                     Loop
                 End If
 
                 cnt = 0
-                Do While cnt < lb1.Items.Count
-                    My.Computer.Network.DownloadFile(ftpPath & lb1.Items(cnt), UpPath & lb1.Items(cnt), Benutzer, PW)
+                Do While cnt < lbVorhanden.Items.Count
+                    My.Computer.Network.DownloadFile(ftpPath & lbVorhanden.Items(cnt), UpPath & lbVorhanden.Items(cnt), Benutzer, PW)
                     cnt = cnt + 1
                 Loop
 
-                'lb1 = beide listen gleich
+                'lbVorhanden = beide listen gleich
 
                 cnt = 0
-                Do While cnt < lb1.Items.Count
-                    Dim fininfoup As New System.IO.FileInfo(UpPath & lb1.Items(cnt))
-                    result = fininfoup.Length
-                    Dim fininfolo As New System.IO.FileInfo(AppPath & lb1.Items(cnt))
-                    Dim newResult As Long = fininfolo.Length
-                    If result <> newResult OrElse Not File.ReadAllBytes(UpPath & lb1.Items(cnt)).SequenceEqual(File.ReadAllBytes(AppPath & lb1.Items(cnt))) Then
-                        'lb2 = Lokale Dateien mit anderer Dateilänge oder anderem Inhalt
-                        lb2.Items.Add(lb1.Items(cnt))
-                        TreeView1.Nodes.Add(lb1.Items(cnt))
+                Do While cnt < lbVorhanden.Items.Count
+                    Dim fininfoup As New System.IO.FileInfo(UpPath & lbVorhanden.Items(cnt))
+                    Dim fininfolo As New System.IO.FileInfo(AppPath & lbVorhanden.Items(cnt))
+                    If fininfoup.Length <> fininfolo.Length OrElse Not File.ReadAllBytes(UpPath & lbVorhanden.Items(cnt)).SequenceEqual(File.ReadAllBytes(AppPath & lbVorhanden.Items(cnt))) Then
+                        'lbDownload = Lokale Dateien mit anderer Dateilänge oder anderem Inhalt
+                        lbDownload.Items.Add(lbVorhanden.Items(cnt))
+                        TreeView1.Nodes.Add(lbVorhanden.Items(cnt))
                     End If
                     cnt = cnt + 1
                 Loop
 
                 cnt = 0
-                If lb2.Items.Count Then
-                    Do While cnt < lb2.Items.Count
+                If lbDownload.Items.Count Then
+                    Do While cnt < lbDownload.Items.Count
                         Dim myCopy As String
-                        If lb2.Items(cnt) = "Updater.exe" Then
+                        If lbDownload.Items(cnt) = "Updater.exe" Then
                             myCopy = "DL_"
                         Else
                             myCopy = ""
                         End If
                         'Aktualisierung starten
-                        My.Computer.FileSystem.CopyFile(UpPath & lb2.Items(cnt), AppPath & myCopy & lb2.Items(cnt), True)
-                        LogMessage("Datei " & lb2.Items(cnt) & " im Download.", Logdatei)
+                        My.Computer.FileSystem.CopyFile(UpPath & lbDownload.Items(cnt), AppPath & myCopy & lbDownload.Items(cnt), True)
+                        LogMessage("Datei " & lbDownload.Items(cnt) & " im Download.", Logdatei)
                         cnt = cnt + 1
                     Loop
                     Label4.Text = "Aktualisierung fertig "
@@ -131,7 +127,7 @@ Public Class fmStart
                 End If
             Catch ex As Exception
                 If Reader IsNot Nothing Then Reader.Close()
-                MsgBox(Err.Number & (ex.Message & ex.StackTrace.ToString))
+                MsgBox(Err.Number & (ex.Message & ex.StackTrace))
                 Timer2.Enabled = True
             End Try
         Else
