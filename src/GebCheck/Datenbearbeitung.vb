@@ -31,7 +31,7 @@ Public Class Datenbearbeitung
             e.Value = GeburtsdatumDateTimePicker.Value
         End If
     End Sub
-    Private Sub Form1_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub Datenbearbeitung_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         con.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + (My.Application.Info.DirectoryPath & "\Geb.mdb")
 
         cmd.Connection = con
@@ -40,7 +40,7 @@ Public Class Datenbearbeitung
 
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Datenbearbeitung_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         'Abfrage Status aus Optionen
         If Optionen.rb_Alles_anzeigen.Checked Then
@@ -179,38 +179,36 @@ Public Class Datenbearbeitung
         'Löschen eines Datensatzes ?
         If löschen = True And GeburtstagDataGridView.RowCount = 1 Then
             löschen = False
-            GoTo MarkierenObere
+            GoTo Felder_sperren
         End If
 
         'Code wird nicht ausgeführt, wenn der DS gelöscht ist, weil die Felder sind dann nicht Enabled !
         If Label10.Visible Then
             If E_Mail_AdresseTextBox.Text = "" Then GoTo Infos
         End If
-        Dim MarkierenKübel As String = ""
-        If MarkierenKübel = VornameTextBox.Text Then 'hier erst Vorname, da hier später subtrahiert wird
+        If VornameTextBox.Text = "" Then 'hier erst Vorname, da hier später subtrahiert wird
             GoTo Infos
         End If
-        If MarkierenKübel = NachnameTextBox.Text Then
+        If NachnameTextBox.Text = "" Then
             GoTo Infos
         End If
-        If MarkierenKübel = CStr(GeburtsdatumDateTimePicker.Value) Then
+        If CStr(GeburtsdatumDateTimePicker.Value) = "" Then
             GoTo Infos
         End If
         ' A ComboBox with nothing selected gives Nothing, which VB compares as equal to "", so it
         ' also fails the required-field check.
-        If MarkierenKübel = PrivatComboBox.SelectedItem Then
+        If PrivatComboBox.SelectedItem = "" Then
             If Label10.Visible Then
-                Dim Pflichtflag As String = ""
                 GoTo Infos
             Else
                 GoTo Infos
             End If
         End If
 
-        If MarkierenKübel = E_Mail_sendenComboBox.SelectedItem Then GoTo Infos
-        GoTo MarkierenLöschen
+        If E_Mail_sendenComboBox.SelectedItem = "" Then GoTo Infos
+        GoTo Speichern
 
-MarkierenObere:
+Felder_sperren:
 
 
 
@@ -229,7 +227,7 @@ MarkierenObere:
         Mobiles_TelTextBox.Enabled = False
         CheckBox1.Enabled = False
 
-MarkierenLöschen:
+Speichern:
         Me.GeburtstagBindingSource.EndEdit()
         Me.GeburtstagBindingSource.EndEdit()
         ' UpdateAll writes inserts, then updates, then deletes to the database file, as set by
@@ -318,13 +316,11 @@ Infos:
     End Sub
     Private Sub TextBox1_KeyUp_1(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox1.KeyUp
         'Suchfeld
-        If e.KeyValue = 13 Then btn_Suchen.PerformClick()
+        If e.KeyCode = Keys.Enter Then btn_Suchen.PerformClick()
         ' The first typed letter is made upper case. Setting Text puts the caret at the start, so
         ' it is moved back to the end.
         If Len(TextBox1.Text) = 1 Then
-            Dim T As String
-            T = UCase(TextBox1.Text)
-            TextBox1.Text = T
+            TextBox1.Text = UCase(TextBox1.Text)
             TextBox1.SelectionStart = Len(TextBox1.Text)
         End If
         ' The button is only enabled here, never disabled when the field is cleared.
