@@ -22,8 +22,8 @@ Module Fehlerbehandlung
 
     Private Sub GeneralErrorHandler(ByVal sender As Object, ByVal e As System.Threading.ThreadExceptionEventArgs)
         'Anzeige und Log
-        sError = "Unerwarteter Anwendungsfehler: " & vbCrLf & e.Exception.Message.ToString & _
-          vbCrLf & vbCrLf & "Source: " & e.Exception.StackTrace.ToString & _
+        sError = "Unerwarteter Anwendungsfehler: " & vbCrLf & e.Exception.Message & _
+          vbCrLf & vbCrLf & "Source: " & e.Exception.StackTrace & _
           vbCrLf & vbCrLf & "Bitte kontaktieren Sie den Hersteller"
         MsgBox(sError, MsgBoxStyle.Critical, "Fehler...")
         Call Start.LogMessage(sError, Logdatei)

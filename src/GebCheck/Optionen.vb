@@ -97,21 +97,15 @@ Partial Public Class Optionen
 
     Private Sub Optionen_Activated(sender As Object, e As System.EventArgs) Handles Me.Activated
 
-        Dim GeneraleMaileinstellung As String
-        ' Comparing against the empty string means each branch tests whether that mail field is
-        ' blank.
-        GeneraleMaileinstellung = ""
-
-
         ' Any blank field falls through the empty branches to the switch-off path below. Only when
         ' all six are filled is the setting marked complete.
-        If GeneraleMaileinstellung = TextBox2.Text Then
+        If TextBox2.Text = "" Then
 
-        ElseIf GeneraleMaileinstellung = TextBox3.Text Then
-        ElseIf GeneraleMaileinstellung = TextBox4.Text Then
-        ElseIf GeneraleMaileinstellung = TextBox5.Text Then
-        ElseIf GeneraleMaileinstellung = TextBox6.Text Then
-        ElseIf GeneraleMaileinstellung = TextBox7.Text Then
+        ElseIf TextBox3.Text = "" Then
+        ElseIf TextBox4.Text = "" Then
+        ElseIf TextBox5.Text = "" Then
+        ElseIf TextBox6.Text = "" Then
+        ElseIf TextBox7.Text = "" Then
 
         Else
             E_Maileinstellung_OK = True
