@@ -58,7 +58,7 @@ Partial Class Optionen
         Me.btn_Log_drucken = New System.Windows.Forms.Button()
         Me.btn_DB_exportieren = New System.Windows.Forms.Button()
         Me.btn_DB_importieren = New System.Windows.Forms.Button()
-        Me.btn_DB_drucken = New System.Windows.Forms.Button()
+        Me.btn_DB_öffnen = New System.Windows.Forms.Button()
         Me.btn_EA_zurück = New System.Windows.Forms.Button()
         Me.TabPage4 = New System.Windows.Forms.TabPage()
         Me.Label1 = New System.Windows.Forms.Label()
@@ -500,7 +500,7 @@ Partial Class Optionen
         'TabPage3
         '
         Me.TabPage3.Controls.Add(Me.btn_EA_zurück)
-        Me.TabPage3.Controls.Add(Me.btn_DB_drucken)
+        Me.TabPage3.Controls.Add(Me.btn_DB_öffnen)
         Me.TabPage3.Controls.Add(Me.btn_DB_importieren)
         Me.TabPage3.Controls.Add(Me.btn_DB_exportieren)
         Me.TabPage3.Controls.Add(Me.btn_Log_drucken)
@@ -559,14 +559,14 @@ Partial Class Optionen
         Me.btn_DB_importieren.Text = "Datenbank importieren"
         Me.btn_DB_importieren.UseVisualStyleBackColor = True
         '
-        'btn_DB_drucken
+        'btn_DB_öffnen
         '
-        Me.btn_DB_drucken.Location = New System.Drawing.Point(250, 96)
-        Me.btn_DB_drucken.Name = "btn_DB_drucken"
-        Me.btn_DB_drucken.Size = New System.Drawing.Size(200, 30)
-        Me.btn_DB_drucken.TabIndex = 5
-        Me.btn_DB_drucken.Text = "Datenbank öffnen"
-        Me.btn_DB_drucken.UseVisualStyleBackColor = True
+        Me.btn_DB_öffnen.Location = New System.Drawing.Point(250, 96)
+        Me.btn_DB_öffnen.Name = "btn_DB_öffnen"
+        Me.btn_DB_öffnen.Size = New System.Drawing.Size(200, 30)
+        Me.btn_DB_öffnen.TabIndex = 5
+        Me.btn_DB_öffnen.Text = "Datenbank öffnen"
+        Me.btn_DB_öffnen.UseVisualStyleBackColor = True
         '
         'btn_EA_zurück
         '
@@ -1262,7 +1262,7 @@ Partial Class Optionen
     Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
     Friend WithEvents btn_DB_importieren As System.Windows.Forms.Button
     Friend WithEvents btn_Log_speichern As System.Windows.Forms.Button
-    Friend WithEvents btn_DB_drucken As System.Windows.Forms.Button
+    Friend WithEvents btn_DB_öffnen As System.Windows.Forms.Button
     Friend WithEvents btn_Log_drucken As System.Windows.Forms.Button
     Friend WithEvents btn_DB_exportieren As System.Windows.Forms.Button
     Friend WithEvents btn_Log_öffnen As System.Windows.Forms.Button

@@ -331,12 +331,12 @@ Partial Public Class Optionen
         PW.ShowDialog()
 
         If PW.PWOK = True Then
-            Dim sfd As New OpenFileDialog
-            sfd.Filter = "Datenbank|*.mdb"
+            Dim ofd As New OpenFileDialog
+            ofd.Filter = "Datenbank|*.mdb"
 
-            If sfd.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                LogMessage("Datenbank importiert von " & sfd.FileName, Logdatei)
-                File.Copy(sfd.FileName, Start.DB, True)
+            If ofd.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                LogMessage("Datenbank importiert von " & ofd.FileName, Logdatei)
+                File.Copy(ofd.FileName, Start.DB, True)
                 MsgBox("Datenbank erfolgreich importiert!", vbInformation)
                 Bearbeitet = True
             End If
@@ -344,7 +344,7 @@ Partial Public Class Optionen
     End Sub
 
 
-    Private Sub btn_DB_drucken_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_DB_drucken.Click
+    Private Sub btn_DB_öffnen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_DB_öffnen.Click
         PW.PWAbfragetext = "Administratorpasswort"
         PW.ShowDialog()
 

@@ -161,7 +161,7 @@ Public Class OptionenTests
         In_Optionen(Fenster, Sub(o)
                                  Klicken(o.btn_DB_exportieren)
                                  Klicken(o.btn_DB_importieren)
-                                 Klicken(o.btn_DB_drucken)
+                                 Klicken(o.btn_DB_öffnen)
                              End Sub, Passwort("admin"), Datei(Ausfuhr), Passwort("admin"), Datei(Einfuhr), Passwort("admin"))
         Assert.Equal({"Datenbank erfolgreich exportiert!", "Datenbank erfolgreich importiert!"}, Meldungen)
         Assert.Equal({"Export", "Import"}, Datensätze().Select(Function(z) z.Nachname))
